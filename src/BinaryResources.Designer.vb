@@ -2,6 +2,17 @@ Partial Friend Module BinaryResources
 
     Private _resourceCulture As Global.System.Globalization.CultureInfo
 
+    Private _resourceManager As Global.System.Resources.ResourceManager
+
+    Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+        Get
+            If _resourceManager Is Nothing Then
+                _resourceManager = New Global.System.Resources.ResourceManager("App.Resources.BinaryResources", GetType(BinaryResources).Assembly)
+            End If
+            Return _resourceManager
+        End Get
+    End Property
+
     Friend ReadOnly Property Blob16LF1719() As Byte()
         Get
             Dim obj As Object = ResourceManager.GetObject(ResourceStringDecoder.ReadEncodedString(6848), _resourceCulture)
