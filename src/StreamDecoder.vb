@@ -156,7 +156,7 @@ Class StreamDecoder
                     decryptBuffer.Capacity = decryptCapacity
                 End If
             End If
-            decryptBuffer.Position = 0
+            decryptBuffer.SetLength(0)
 
             Dim decryptor As System.Security.Cryptography.ICryptoTransform = des.CreateDecryptor()
             Dim ChuckSize As Integer = decryptor.InputBlockSize
@@ -195,7 +195,7 @@ Class StreamDecoder
                     inflateBuffer.Capacity = inflateCapacity
                 End If
             End If
-            inflateBuffer.Position = 0
+            inflateBuffer.SetLength(0)
 
             Dim inflater As New System.IO.Compression.DeflateStream(source, System.IO.Compression.CompressionMode.Decompress)
             'Read the file in chucks
