@@ -35,25 +35,42 @@ Public Class ResourceHelpersTests
         Assert.Throws(Of ArgumentNullException)(Function() ReadAssetManifest("NONE"))
     End Sub
 
-    Private Shared Function Patch(ByVal groupId As String, ByVal sectionOffset As String, ByVal entry As String) As String
+    Private Shared Function PatchFile(ByVal xml As String) As String
         Dim path As String = System.IO.Path.GetTempFileName()
-        File.WriteAllText(path, "<S13984><S14017>1</S14017><S14028><S14049>" & groupId & "</S14049><S14060>1</S14060>" &
-            "<S14083><S14112>" & sectionOffset & "</S14112><S14123>1</S14123><S14150>" & entry & "</S14150></S14083></S14028></S13984>")
+        File.WriteAllText(path, xml)
         PatchXmlResources("16lf1719", path)
-        Patch = File.ReadAllText(path)
+        PatchFile = File.ReadAllText(path)
         File.Delete(path)
+    End Function
+
+    Private Shared Function Patch(ByVal groupId As String, ByVal sectionOffset As String, ByVal entry As String) As String
+        Return PatchFile("<S13984><S14017>1</S14017><S14028_0><S14049>" & groupId & "</S14049><S14060>1</S14060>" &
+            "<S14083_0><S14112>" & sectionOffset & "</S14112><S14123>1</S14123><S14150_0>" & entry & "</S14150_0></S14083_0></S14028_0></S13984>")
     End Function
 
     Private Shared Function EntryXml(ByVal xml As String) As String
         Dim doc As New XmlDocument()
         doc.LoadXml(xml)
-        Return doc.SelectSingleNode("//S14150").InnerXml
+        Return doc.SelectSingleNode("//S14150_0").InnerXml
     End Function
 
     <Fact>
-    Public Sub PatchXmlResourcesNamesMatchedEntries()
-        Assert.Equal("<S14187>S139252</S14187><S14200>Beta</S14200>", EntryXml(Patch("S13925E0000010", "40", "<S14187>S139252</S14187>")))
-        Assert.Equal("<S14187>1</S14187><S14200>Alpha</S14200>", EntryXml(Patch(" 10 ", "40", "<S14187>1</S14187><S14200>old</S14200>")))
+    Public Sub PatchXmlResourcesNamesMatchedEntriesInEveryNode()
+        ' The first group and the first section of the second group are unmatched.
+        Dim doc As New XmlDocument()
+        doc.LoadXml(PatchFile("<S13984><S14017>2</S14017>" &
+            "<S14028_0><S14049>30</S14049><S14060>1</S14060><S14083_0><S14112>40</S14112><S14123>1</S14123>" &
+            "<S14150_0><S14187>1</S14187></S14150_0></S14083_0></S14028_0>" &
+            "<S14028_1><S14049> S13925E0000010 </S14049><S14060>2</S14060><S14083_0><S14112>44</S14112><S14123>1</S14123>" &
+            "<S14150_0><S14187>1</S14187></S14150_0></S14083_0><S14083_1><S14112>40</S14112><S14123>2</S14123>" &
+            "<S14150_0><S14187>S139252</S14187></S14150_0><S14150_1><S14187>1</S14187><S14200>old</S14200></S14150_1>" &
+            "</S14083_1></S14028_1></S13984>"))
+        Dim entries As New List(Of String)
+        For Each node As XmlNode In doc.SelectNodes("//*[S14187]")
+            entries.Add(node.InnerXml)
+        Next
+        Assert.Equal(New String() {"<S14187>1</S14187>", "<S14187>1</S14187>", "<S14187>S139252</S14187><S14200>Beta</S14200>",
+            "<S14187>1</S14187><S14200>Alpha</S14200>"}, entries.ToArray())
     End Sub
 
     <Fact>
@@ -77,7 +94,7 @@ Public Class ResourceHelpersTests
     <Fact>
     Public Sub PatchXmlResourcesBadGroupIdAbortsBeforeSaving()
         Dim path As String = System.IO.Path.GetTempFileName()
-        Dim xml As String = "<S13984><S14017>1</S14017><S14028><S14049>zz</S14049><S14060>0</S14060></S14028></S13984>"
+        Dim xml As String = "<S13984><S14017>1</S14017><S14028_0><S14049>zz</S14049><S14060>0</S14060></S14028_0></S13984>"
         File.WriteAllText(path, xml)
         Assert.Throws(Of FormatException)(Sub() PatchXmlResources("16lf1719", path))
         Assert.Equal(xml, File.ReadAllText(path))
