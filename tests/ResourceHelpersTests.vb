@@ -83,12 +83,8 @@ Public Class ResourceHelpersTests
 
     <Fact>
     Public Sub PatchXmlResourcesTwiceGivesTheSameFile()
-        Dim path As String = System.IO.Path.GetTempFileName()
-        File.WriteAllText(path, Patch("10", "40", "<S14187>2</S14187>"))
-        Dim once As String = File.ReadAllText(path)
-        PatchXmlResources("16lf1719", path)
-        Assert.Equal(once, File.ReadAllText(path))
-        File.Delete(path)
+        Dim once As String = Patch("10", "40", "<S14187>2</S14187>")
+        Assert.Equal(once, PatchFile(once))
     End Sub
 
     <Fact>
