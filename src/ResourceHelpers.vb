@@ -61,9 +61,9 @@ Friend Module ResourceHelpers
                 resourceName = resourceName.Substring(0, resourceName.Length - 1)
 
                 resource = BinaryResources.ResourceManager.GetObject(resourceName)
-                If (resource Is Nothing) Then
-                    Return groups
-                End If
+            End If
+            If (resource Is Nothing) Then
+                Return groups
             End If
         End If
 

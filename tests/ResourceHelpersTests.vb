@@ -32,7 +32,7 @@ Public Class ResourceHelpersTests
         ' Upper-cased, and the second lookup drops the final character.
         Assert.Equal(2, ReadAssetManifest("ms13934").Count)
         Assert.Empty(ReadAssetManifest("NONES13934"))
-        Assert.Throws(Of ArgumentNullException)(Function() ReadAssetManifest("NONE"))
+        Assert.Empty(ReadAssetManifest("NONE"))
     End Sub
 
     Private Shared Function PatchFile(ByVal xml As String) As String
