@@ -207,7 +207,7 @@ Class StreamDecoder
                 If (bytesInflated > 0) Then
                     inflateBuffer.Write(chunk, 0, bytesInflated)
                 End If
-            Loop While (bytesInflated >= chunkSize)
+            Loop While (bytesInflated > 0)
             output = inflateBuffer
         End If
 
