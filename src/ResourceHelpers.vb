@@ -257,16 +257,19 @@ Friend Module ResourceHelpers
     ''' </summary>
     Public Function LoadPrivateFont(ByVal data As Byte()) As PrivateFontCollection
 
-        Dim fonts As New PrivateFontCollection()
+        Dim fonts As PrivateFontCollection = Nothing
 
         Try
 
             fonts = New PrivateFontCollection
 
             Dim buffer As IntPtr = Runtime.InteropServices.Marshal.AllocCoTaskMem(data.Length)
-            Runtime.InteropServices.Marshal.Copy(data, 0, buffer, data.Length)
-            fonts.AddMemoryFont(buffer, data.Length)
-            Runtime.InteropServices.Marshal.FreeCoTaskMem(buffer)
+            Try
+                Runtime.InteropServices.Marshal.Copy(data, 0, buffer, data.Length)
+                fonts.AddMemoryFont(buffer, data.Length)
+            Finally
+                Runtime.InteropServices.Marshal.FreeCoTaskMem(buffer)
+            End Try
 
         Catch ex As Exception
 
@@ -278,8 +281,8 @@ Friend Module ResourceHelpers
 
     Public Sub WriteBytesToFile(ByVal data As Byte(), ByVal path As String)
         ' FileMode.Create truncates an existing file at this path.
-        Dim file As New System.IO.FileStream(path, IO.FileMode.Create, IO.FileAccess.Write)
-        file.Write(data, 0, data.Length)
-        file.Close()
+        Using file As New System.IO.FileStream(path, IO.FileMode.Create, IO.FileAccess.Write)
+            file.Write(data, 0, data.Length)
+        End Using
     End Sub
 End Module
