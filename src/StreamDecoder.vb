@@ -124,10 +124,10 @@ Class StreamDecoder
         ' ReadByte returns -1 at end of stream, and CUShort(-1) throws OverflowException. Example:
         ' a stored 0xF5 inverts to 0xFF0A, which sets both the encrypted and the compressed bits.
         Dim flags As UShort = CUShort(input.ReadByte())
-        flags = CUShort(Not flags)
+        flags = Not flags
 
         'Decrypt the file
-        If ((CUShort(flags) And EncryptedFlag) <> 0) Then
+        If ((flags And EncryptedFlag) <> 0) Then
             Dim des As New System.Security.Cryptography.DESCryptoServiceProvider()
             Dim iv As Byte() = New Byte(7) {}
             input.Read(iv, 0, 8)
@@ -136,14 +136,14 @@ Class StreamDecoder
             input.Read(key, 0, 8)
 
             'Use default key if none is provided
-            Dim bKeyEmpty As Boolean = True
+            Dim keyEmpty As Boolean = True
             For Each b As Byte In key
                 If (b <> 0) Then
-                    bKeyEmpty = False
+                    keyEmpty = False
                     Exit For
                 End If
             Next
-            If (bKeyEmpty = True) Then
+            If keyEmpty Then
                 key = GetPublicKeyToken(System.Reflection.Assembly.GetExecutingAssembly())
             End If
 
@@ -159,24 +159,23 @@ Class StreamDecoder
             decryptBuffer.SetLength(0)
 
             Dim decryptor As System.Security.Cryptography.ICryptoTransform = des.CreateDecryptor()
-            Dim ChuckSize As Integer = decryptor.InputBlockSize
-            Dim outputBlockSize As Integer = decryptor.OutputBlockSize
-            Dim out_buf As Byte() = New Byte(decryptor.OutputBlockSize - 1) {}
-            Dim in_buf As Byte() = New Byte(decryptor.InputBlockSize - 1) {}
+            Dim blockSize As Integer = decryptor.InputBlockSize
+            Dim outputBlock As Byte() = New Byte(decryptor.OutputBlockSize - 1) {}
+            Dim inputBlock As Byte() = New Byte(blockSize - 1) {}
             Dim position As Integer = CInt(input.Position)
             Dim nBytes As Integer
             ' Whole blocks are transformed while more than one block remains. The last 1 to 8
             ' bytes go to TransformFinalBlock, which removes padding. Example: 24 bytes after the
             ' header means two loop blocks and one final block.
-            Do While (position + ChuckSize < input.Length)
-                Dim bytesRead As Integer = input.Read(in_buf, 0, ChuckSize)
-                nBytes = decryptor.TransformBlock(in_buf, 0, ChuckSize, out_buf, 0)
-                decryptBuffer.Write(out_buf, 0, nBytes)
-                position += ChuckSize
+            Do While (position + blockSize < input.Length)
+                input.Read(inputBlock, 0, blockSize)
+                nBytes = decryptor.TransformBlock(inputBlock, 0, blockSize, outputBlock, 0)
+                decryptBuffer.Write(outputBlock, 0, nBytes)
+                position += blockSize
             Loop
-            Dim count As Integer = input.Read(in_buf, 0, CInt(input.Length - position))
+            input.Read(inputBlock, 0, CInt(input.Length - position))
             ' use the InputCount parameter instead of the InputBuffer.Length:
-            Dim finalBlock As Byte() = decryptor.TransformFinalBlock(in_buf, 0, CInt(input.Length - position))
+            Dim finalBlock As Byte() = decryptor.TransformFinalBlock(inputBlock, 0, CInt(input.Length - position))
             decryptBuffer.Write(finalBlock, 0, finalBlock.Length)
 
             ' Decompression then reads the decrypted bytes rather than the raw input.
@@ -187,7 +186,7 @@ Class StreamDecoder
 
 
         'Decompress the file
-        If ((CUShort(flags) And CompressedFlag) <> 0) Then
+        If ((flags And CompressedFlag) <> 0) Then
             If (inflateBuffer Is Nothing) Then
                 If (inflateCapacity = Integer.MinValue) Then
                     inflateBuffer.Capacity = CInt(source.Length) * 2
@@ -198,7 +197,7 @@ Class StreamDecoder
             inflateBuffer.SetLength(0)
 
             Dim inflater As New System.IO.Compression.DeflateStream(source, System.IO.Compression.CompressionMode.Decompress)
-            'Read the file in chucks
+            'Read the file in chunks
             Dim chunkSize As Integer = 1000
             Dim bytesInflated As Integer
             Dim chunk As Byte() = New Byte(chunkSize - 1) {}
@@ -217,7 +216,7 @@ Class StreamDecoder
 
         ' With neither flag set, the bytes after the 4-byte header are returned unchanged.
         Dim remaining As Byte() = New Byte(CInt(input.Length - input.Position) - 1) {}
-        Dim bytes As Integer = input.Read(remaining, 0, remaining.Length)
+        input.Read(remaining, 0, remaining.Length)
         Return remaining
     End Function
 
