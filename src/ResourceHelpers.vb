@@ -43,7 +43,7 @@ Friend Module ResourceHelpers
         resourceName = resourceName.ToUpper()
 
         If resourceName.Length > 0 Then
-            If (resourceName(0).ToString.ToUpper = ResourceStringDecoder.ReadEncodedString(13928)) Then
+            If (resourceName(0).ToString = ResourceStringDecoder.ReadEncodedString(13928)) Then
                 resourceName = ResourceStringDecoder.ReadEncodedString(13931) & resourceName.Substring(1, resourceName.Length - 1)
             End If
 
@@ -90,7 +90,7 @@ Friend Module ResourceHelpers
 
                 ' Keeps the low 29 bits. For example, 0xE0000010 becomes 0x10, so the top three
                 ' bits never take part in FindById matching.
-                group.Id = Convert.ToUInt32(parts(1), 16) And (Convert.ToUInt32(&H1FFFFFFF))
+                group.Id = Convert.ToUInt32(parts(1), 16) And &H1FFFFFFFUI
                 group.Offset = Convert.ToUInt32(parts(2), 16)
                 group.Size = Convert.ToUInt32(parts(3), 16)
 
@@ -182,7 +182,7 @@ Friend Module ResourceHelpers
             Dim groupId As UInteger = ParseHexUInt(groupNode.SelectSingleNode(ResourceStringDecoder.ReadEncodedString(14049)).InnerText)
             Dim sectionCount As Integer = Integer.Parse(groupNode.SelectSingleNode(ResourceStringDecoder.ReadEncodedString(14060)).InnerText)
 
-            'Search the Externals List
+            ' Find the manifest group with this id.
             group = AssetGroup.FindById(groups, groupId)
             If (group Is Nothing) Then
                 Continue For
@@ -204,7 +204,6 @@ Friend Module ResourceHelpers
                     Continue For
                 End If
 
-                'Each Function
                 Dim entryIndex As Integer
 
 
@@ -237,12 +236,11 @@ Friend Module ResourceHelpers
                         Dim element As XmlElement
 
                         element = doc.CreateElement(ResourceStringDecoder.ReadEncodedString(14200))
-                        element.InnerText = (entry.Name)
+                        element.InnerText = entry.Name
 
-                        Dim appended As XmlNode
-                        appended = entryNode.AppendChild(element)
+                        entryNode.AppendChild(element)
                     Else
-                        nameNode.InnerText = (entry.Name)
+                        nameNode.InnerText = entry.Name
                     End If
                 Next
             Next
