@@ -9,9 +9,14 @@ Friend Class AssetGroup
     Public Sections As New List(Of AssetSection)
 
     ''' <summary>
-    ''' Matches on the low 29 bits, the only ones that ReadAssetManifest keeps.
+    ''' The low 29 bits of an id, the only ones that ReadAssetManifest keeps.
+    ''' </summary>
+    Public Const IdMask As UInteger = &H1FFFFFFFUI
+
+    ''' <summary>
+    ''' Matches on the IdMask bits only.
     ''' </summary>
     Public Shared Function FindById(ByVal groups As List(Of AssetGroup), ByVal id As UInteger) As AssetGroup
-        Return groups.Find(Function(group) group.Id = (id And &H1FFFFFFFUI))
+        Return groups.Find(Function(group) group.Id = (id And IdMask))
     End Function
 End Class

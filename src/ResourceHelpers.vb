@@ -90,7 +90,7 @@ Friend Module ResourceHelpers
 
                 ' Keeps the low 29 bits. For example, 0xE0000010 becomes 0x10, so the top three
                 ' bits never take part in FindById matching.
-                group.Id = Convert.ToUInt32(parts(1), 16) And &H1FFFFFFFUI
+                group.Id = Convert.ToUInt32(parts(1), 16) And AssetGroup.IdMask
                 group.Offset = Convert.ToUInt32(parts(2), 16)
                 group.Size = Convert.ToUInt32(parts(3), 16)
 
